@@ -15,17 +15,17 @@ Public Class Form15
         ' Cleared first so that a warning from an earlier compute cannot block this one.
         intPress = 0
         If txtSection.Text = "" Then
-            intP(1) = MsgBox("Enter Section Particulars !", MsgBoxStyle.OkOnly + _
+            intP(1) = MsgBox("Enter Section Particulars !", MsgBoxStyle.OkOnly Or _
              MsgBoxStyle.DefaultButton1, "Section Particulars not given !")
         ElseIf txtKm.Text = "" Then
             intP(2) = MsgBox("Enter Location Details(Km/TP nos) !", _
-             MsgBoxStyle.OkOnly + MsgBoxStyle.DefaultButton1, _
+             MsgBoxStyle.OkOnly Or MsgBoxStyle.DefaultButton1, _
              "Location Details not given")
         ElseIf txtD1.Text = "" Then
-            intP(3) = MsgBox("Enter Track centre details D1 !", MsgBoxStyle.OkOnly + _
+            intP(3) = MsgBox("Enter Track centre details D1 !", MsgBoxStyle.OkOnly Or _
              MsgBoxStyle.DefaultButton1, "D1 Dimensions not given")
         ElseIf txtD2.Text = "" Then
-            intP(4) = MsgBox("Enter Track centre details D2!", MsgBoxStyle.OkOnly + _
+            intP(4) = MsgBox("Enter Track centre details D2!", MsgBoxStyle.OkOnly Or _
             MsgBoxStyle.DefaultButton1, "D2 Dimensions not given")
         Else
             strG = txtG.Text
@@ -131,7 +131,7 @@ Public Class Form15
             ' An OK-only box returns 1, so intPress becomes 1 here, and that blocks the results
             ' below.
             If sngR1 <= 218000 Then
-                intPress = MsgBox(" Increas number of long sleepers for removal or Change track centres ", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Connecting Curve too Sharp")
+                intPress = MsgBox(" Increas number of long sleepers for removal or Change track centres ", MsgBoxStyle.Critical Or MsgBoxStyle.OkOnly, "Connecting Curve too Sharp")
             End If
 
             If intPress <> 1 Then
