@@ -225,7 +225,7 @@ Public Class Form1
                     sngN = 8.5 : sngA = 12000 : sngM = 14295 : sngK = 3109
                 Case "52 Kg 1 in 8.5 SLH/CFH (CMS-W)"
                     sngN = 8.5 : sngA = 12000 : sngM = 14295 : sngK = 1979
-                Case "90 R Kg 1 in 8.5 SLH/CFH (CMS-W)"
+                Case "90 R in 1 in 8.5 SLH/CFH (CMS-W)"
                     sngN = 8.5 : sngA = 12000 : sngM = 14295 : sngK = 1965
                 Case "60 Kg 1 in 16 CFH (CMS-CONC)"  ' latest figures as advised by DB CE
                     sngN = 16 : sngA = 20970 : sngM = 26794 : sngK = 12764 : sngG = 1673
@@ -303,7 +303,7 @@ Public Class Form1
                     End If
                 Case "90 R 1 in 20 CFH (ORDY-W)"
                     sngN = 20 : sngA = 24664 : sngM = 33540 : sngK = 5930
-                Case "90 R 1 in 20 CFH (CMS-W)"
+                Case "90R 1 in 20 CFH (CMS-W)"
                     sngN = 20 : sngA = 24664 : sngM = 33540 : sngK = 4578
             End Select
             ' This leaves the method so the metre gauge block is never evaluated for a broad gauge

@@ -84,6 +84,7 @@ Public Class Form10
         optT1.Enabled = False
         txtS.ReadOnly = False
         txtTrcent.ReadOnly = False
+        txtRadius.ReadOnly = False
         lblRadius.Visible = True
         txtRadius.Visible = True
         lblS.Visible = True
@@ -452,7 +453,7 @@ Public Class Form10
         lblModK.Visible = False
         txtModK.Visible = False
         txtConc.Visible = False
-        Grid1.RowCount = 1
+        Grid1.RowCount = 0
         ' 47 px fits the header and one row, and each transfer adds 22 px.
         Grid1.Height = 23 * 2 + 1
         ' 541 px is the sum of the six column widths (40 + 230 + 60 + 70 + 70 + 70 = 540) plus 1.

@@ -120,6 +120,8 @@ Public Class Form15
                 sngS = CSng(Int(sngS + 0.5))
                 sngR1 = sngR1 - 6000
             Loop
+            ' The last pass lowered R1 below the radius that gave T and S; take it back.
+            sngR1 = sngR1 + 6000
             ' The crossover is symmetric: two turnout-and-tangent runs plus the middle straight.
             sngX = CSng(2 * (sngB + sngT) * Math.Cos(sngF) + (2 * sngT + sngS) * Math.Cos(sngPHI))
             sngX1 = CSng((sngB + sngT) * Math.Cos(sngF) + sngT * Math.Cos(sngPHI))
@@ -147,8 +149,8 @@ Public Class Form15
                 txtX2.Text = Format((sngA + sngX2), "####")
                 txtY2.Text = Format(sngY2, "####")
                 txtOL.Text = Format(sngOL, "####")
-                ' 6 is the Yes result of the sleeper-removal question.
-                If intY = 6 Or Form1.intY = 7 Then
+                ' 6 and 7 are the Yes and No results of the sleeper-removal question.
+                If intY = 6 Or intY = 7 Then
                     txtModK.Visible = True
                     lblModK.Visible = True
                     txtConc.Visible = True

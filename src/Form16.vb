@@ -109,51 +109,51 @@ Public Class Form16
             ' only with the MG table.
             lblCrossing.Visible = True
             Grid1.Rows.Add(New Object() {"75R", "1 in 8.5 CMS", "S.L.H", 7986, 10376, 840, 8529, 1847, _
-                "RDSO/T-393"})
+                "", "RDSO/T-393"})
             Grid1.Rows.Add(New Object() {"75R", "1 in 8.5 CMS", "C.F.H", 7986, 10376, 1500, 8529, 1847, _
-                    "RDSO/T-386"})
+                    "", "RDSO/T-386"})
             Grid1.Rows.Add(New Object() {"60R", "1 in 8.5 CMS", "S.L.H", 7986, 10360, 840, 8529, 1831, _
-                    "RDSO/T-379"})
+                    "", "RDSO/T-379"})
             Grid1.Rows.Add(New Object() {"60R", "1 in 8.5 CMS", "C.F.H", 7986, 10360, 15000, 8529, 1831, _
-                    "RDSO/T-372"})
+                    "", "RDSO/T-372"})
             Grid1.Rows.Add(New Object() {"75R", "1 in 12 CMS", "S.F.H", 11287, 14321, 1500, 12021, 2300, _
-                    "RDSO/T-394"})
+                    "", "RDSO/T-394"})
             Grid1.Rows.Add(New Object() {"75R", "1 in 12 CMS", "Partly C.F.H", 11287, 14321, 1500, 12021, 2300, _
-                    "RDSO/T-401"})
+                    "", "RDSO/T-401"})
             Grid1.Rows.Add(New Object() {"60R", "1 in 12 CMS", "S.F.H", 11287, 14296, 1500, 12021, 2275, _
-                   "RDSO/T-367"})
+                   "", "RDSO/T-367"})
             Grid1.Rows.Add(New Object() {"60R", "1 in 12 CMS", "Partly C.F.H", 11287, 14296, 1500, 12021, 2275, _
-                  "RDSO/T-423"})
+                  "", "RDSO/T-423"})
             Grid1.Rows.Add(New Object() {"75R", "1 in 16 CMS", "C.F.H", 12309, 19054, 844, 160151, 3039, _
-                  "RDSO/T-189"})
+                  "", "RDSO/T-189"})
             Grid1.Rows.Add(New Object() {"52Kg", "1 in 12 PSC CMS", "Partly C.F.H", 11287, 14489, 1500, 12021, _
-                    2468, "T-6450"})
+                    2468, "", "T-6450"})
             Grid1.Rows.Add(New Object() {"", "", "", "", "", "", "", "", ""})                      'put a blank row
             Grid1.Rows.Add(New Object() {"52KG", "1 in 8.5 PSC HTC@", "C.F.H", 7986, 11932, 1500, 8529, _
-                    3403, "T-6327"})
+                    3403, "", "T-6327"})
             Grid1.Rows.Add(New Object() {"", "", "", "", "", "", "", "", ""})                      'put a blank row
             Grid1.Rows.Add(New Object() {"90R", "1 in 8.5 W", "C.F.H", 7981, 11638, 1500, 8530, _
-                    3108, "TA-20497"})
+                    3108, "", "TA-20497"})
             Grid1.Rows.Add(New Object() {"75R", "1 in 8.5 W", "S.L.H", 7986, 11632, 840, 8529, _
-                    3103, "TA-20404 & TA-21004"})
+                    3103, "", "TA-20404 & TA-21004"})
             Grid1.Rows.Add(New Object() {"75R", "1 in 8.5 W", "C.F.H", 7986, 11632, 1500, 8529, _
-                    3103, "TA-20451 & TA-21019"})
+                    3103, "", "TA-20451 & TA-21019"})
             Grid1.Rows.Add(New Object() {"60R", "1 in 8.5 W", "S.L.H", 7986, 11615, 840, 8529, _
-                   2086, "TA-20407 & TA-20460"})
+                   2086, "", "TA-20407 & TA-20460"})
             Grid1.Rows.Add(New Object() {"60R", "1 in 8.5 W", "C.F.H", 7986, 11615, 1500, 8529, _
-                    2086, "TA-20463 & TA-21007"})
+                    2086, "", "TA-20463 & TA-21007"})
             Grid1.Rows.Add(New Object() {"90R", "1 in 12 W", "Partly C.F.H", 11286, 15176, 1500, 12021, _
-                    3155, "TA-20416"})
+                    3155, "", "TA-20416"})
             Grid1.Rows.Add(New Object() {"75R", "1 in 12 W", "S.F.H", 11287, 151666, 1500, 12021, _
-                    3145, "TA-20466"})
+                    3145, "", "TA-20466"})
             Grid1.Rows.Add(New Object() {"75R", "1 in 12 W", "Partly C.F.H", 11287, 15166, 1500, 12021, _
-                    3145, "TA-20401 & TA-21001"})
+                    3145, "", "TA-20401 & TA-21001"})
             Grid1.Rows.Add(New Object() {"60R", "1 in 12 W", "S.F.H", 11287, 15143, 1500, 12021, _
-                    3122, "TA-20464 & TA-21016"})
+                    3122, "", "TA-20464 & TA-21016"})
             Grid1.Rows.Add(New Object() {"60R", "1 in 12 W", "Partly C.F.H", 11287, 15143, 1500, 12021, _
-                    3122, "TA-21410 & TA-21010"})
+                    3122, "", "TA-21410 & TA-21010"})
             Grid1.Rows.Add(New Object() {"60R", "1 in 16 W", "C.F.H", 123097, 19635, 844, 16015, _
-                    3680, "TA-20486 & TA-21001"})
+                    3680, "", "TA-20486 & TA-21001"})
             Grid1.Visible = True
             ' The 24 MG rows need about 472 px at 18 px per row plus the 40 px header, so at 500
             ' px they fit without scrolling.
@@ -215,6 +215,7 @@ Public Class Form16
         ' btnHide.
         btnShow1.Visible = False       'to invisible show button
         Grid2.Height = 600
+        Grid2.Rows.Clear()
         ' Separator rows put the group name in the crossing column and leave the other ten cells
         ' empty. This matches the 11 columns of Grid2.
         Grid2.Rows.Add(New Object() {"", "BG. Wooden", "", "", "", "", "", "", "", "", ""}) 'blank line with BG wooden sleeper data
@@ -302,6 +303,8 @@ Public Class Form16
         Grid2.Visible = False                                   'to hide Grid2 data
         btnHide1.Visible = False  'to hide hide button
         btnShow1.Visible = True  'to show show button
+        lblTitle2.Visible = True
+        lblG.Visible = True
         ' Grid1 is shown again with the gauge rows it was given at load time.
         Grid1.Visible = True                                    'to show data of Grid1 data
     End Sub

@@ -47,7 +47,7 @@ Partial Class Form3
         Me.GB1.Margin = New System.Windows.Forms.Padding(4)
         Me.GB1.Name = "GB1"
         Me.GB1.Padding = New System.Windows.Forms.Padding(4)
-        Me.GB1.Size = New System.Drawing.Size(960, 149)
+        Me.GB1.Size = New System.Drawing.Size(1000, 149)
         Me.GB1.TabIndex = 0
         Me.GB1.TabStop = False
         Me.GB1.Text = "Layout Type"
@@ -152,7 +152,7 @@ Partial Class Form3
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.ClientSize = New System.Drawing.Size(992, 241)
+        Me.ClientSize = New System.Drawing.Size(1032, 241)
         Me.Controls.Add(Me.btnClose)
         Me.Controls.Add(Me.btnProceed)
         Me.Controls.Add(Me.GB1)

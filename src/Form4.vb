@@ -311,6 +311,7 @@ Public Class Form4
         txtGauge.Visible = True
         optG1.Enabled = False
         txtGauge.Text = "Meter Gauge"
+        strGauge = "Meter Gauge"
         cbo2.Visible = True
         cbo1.Visible = False
         GB2.Visible = True

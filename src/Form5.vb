@@ -447,7 +447,7 @@ Public Class Form5
 
         Grid1.Columns.Item("column5").Visible = True
         Grid1.Visible = False
-        Grid1.RowCount = 1
+        Grid1.RowCount = 0
         Grid1.Height = 47
         Grid1.Width = 541
         txtModK.Text = ""

@@ -111,9 +111,10 @@ Public Class Form8
                             txtD1.Text = "D1"
                             txtR.Text = ""
                             txtD.Focus()
+                            txtD.ReadOnly = False
                             btnD.Enabled = True
                             intN = 1
-                            Grid1.RowCount = 1
+                            Grid1.RowCount = 0
                             Grid1.Rows.Add("M.L.", "", "SJm", "0", "0", "P", "", "0", "HCm", "", "0", "---", "---")
                             Grid1.Height = 53
                             Exit Sub
@@ -143,10 +144,11 @@ Public Class Form8
                         txtD1.Text = "D1"
                         txtR.Text = ""
                         txtD.Focus()
+                        txtD.ReadOnly = False
                         btnD.Enabled = True
                         intN = 1
-                        Grid1.RowCount = 1
-                        Grid1.Rows.Add("", "", "SJm", "0", "0", "P", "", "0", "HCm", "", "0", "---", "---")
+                        Grid1.RowCount = 0
+                        Grid1.Rows.Add("M.L.", "", "SJm", "0", "0", "P", "", "0", "HCm", "", "0", "---", "---")
                         Grid1.Height = 53
                     Else
                         Grid1.RowCount = 0
@@ -209,10 +211,10 @@ Public Class Form8
             strP(intN) = "P" & intN
             strHC(intN) = "TP2"
             strS(intN) = "S" & intN
-            Grid1.Rows.Add(strD(intN), sngD, strSJ(intN), "", "", strP(intN), "", "", strHC(intN), "", "", strS(intN), "")
-            btnD.Enabled = False
             sngD(intN) = Val(txtD.Text)
             sngTC(intN) = sngD(intN)
+            Grid1.Rows.Add(strD(intN), sngD(intN), strSJ(intN), "", "", strP(intN), "", "", strHC(intN), "", "", strS(intN), "")
+            btnD.Enabled = False
             txtD.Text = ""
             btnD.Enabled = False
             txtR.Focus()
@@ -235,6 +237,16 @@ Public Class Form8
         sngG = 1676
         cbo1.Visible = True
         cbo2.Visible = False
+        GB2.Visible = True
+    End Sub
+    Private Sub optG2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optG2.CheckedChanged
+        lblGauge.Visible = True
+        txtGauge.Visible = True
+        txtGauge.Text = "Meter Gauge"
+        strGauge = "Meter Gauge"
+        sngG = 1000
+        cbo2.Visible = True
+        cbo1.Visible = False
         GB2.Visible = True
     End Sub
     Private Sub Form8_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
