@@ -43,6 +43,11 @@ Module Ui
         Return Prompts
     End Function
 
+    ''' <summary>Clicks a label, whose Click handler the program uses as a link.</summary>
+    Sub ClickLabel(label As Label)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(label, {EventArgs.Empty})
+    End Sub
+
     Function Click(button As Button, ParamArray replies() As String) As List(Of String)
         Return Answering(AddressOf button.PerformClick, replies)
     End Function
