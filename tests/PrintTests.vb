@@ -1,0 +1,30 @@
+Imports System.IO
+Imports Layout_Calculations.My
+
+' Print through the printer stand-in (stubs/printer.sh): the page lands as a PDF in ~/PDF/.
+Public Class PrintTests
+    Public Sub New()
+        Ui.Reset()
+    End Sub
+
+    <Fact>
+    Public Sub PrintWritesTheComputedFormToAPdf()
+        Dim folder = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Directory.CreateDirectory(folder)
+        Dim before = Directory.GetFiles(folder, "*.pdf").Length
+        Ui.Open(1, 1)
+        Dim f = MyProject.Forms.Form4
+        f.optG1.PerformClick()
+        f.cbo1.Text = "60 Kg 1 in 12 CFH (ORDY-W)"
+        f.optT1.PerformClick()
+        Ui.Click(f.btnCompute)
+        Application.DoEvents()
+        Assert.Single(Ui.Click(f.btnPrint, "OK"))
+        Dim waited = Stopwatch.StartNew()
+        While Directory.GetFiles(folder, "*.pdf").Length = before AndAlso waited.Elapsed.TotalSeconds < 30
+            Threading.Thread.Sleep(200)
+        End While
+        Assert.Equal(before + 1, Directory.GetFiles(folder, "*.pdf").Length)
+        Assert.True(f.Visible)
+    End Sub
+End Class
