@@ -447,8 +447,8 @@ Public Class Form10
         cbo1.Text = "Rail and Type of Crossing"
         cbo2.Text = "Rail and Type of Crossing"
         ' The columns hidden by btnFI for options 1 and 2 are shown again for the next summary.
-        Grid1.Columns("column4").Visible = True
-        Grid1.Columns("column5").Visible = True
+        Grid1.Columns("Column4").Visible = True
+        Grid1.Columns("Column5").Visible = True
         Grid1.Visible = False
         lblModK.Visible = False
         txtModK.Visible = False
@@ -541,12 +541,12 @@ Public Class Form10
             ' The column order is serial, turnout, track centre, radius, straight and overall
             ' length. Option 1 has no radius, so that column is hidden.
             Grid1.Rows.Add(intK, strTO, sngD, sngR1, Format(sngS, "######"), Format(sngOL, "#####"))
-            Grid1.Columns("column4").Visible = False
+            Grid1.Columns("Column4").Visible = False
             Grid1.Width = 471
         End If
         If optT2.Checked Then
             Grid1.Rows.Add(intK, strTO, sngD, sngR1, Format(sngS, "######"), Format(sngOL, "#####"))
-            Grid1.Columns("column5").Visible = False
+            Grid1.Columns("Column5").Visible = False
             Grid1.Width = 471
         End If
         If optT3.Checked Then

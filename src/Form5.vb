@@ -445,7 +445,7 @@ Public Class Form5
         btnHide.Visible = False
         txtRadius.ReadOnly = False
 
-        Grid1.Columns.Item("column5").Visible = True
+        Grid1.Columns.Item("Column5").Visible = True
         Grid1.Visible = False
         Grid1.RowCount = 0
         Grid1.Height = 47
@@ -468,10 +468,10 @@ Public Class Form5
         If optT1.Checked Or optT3.Checked Then
             ' Both branches add the same row; they differ only in the columns shown.
             Grid1.Rows.Add(intK, strTO, sngD, sngR1, Format(sngS, "######"), Format(sngOL, "#####"))
-            Grid1.Columns.Item("column5").Visible = True
+            Grid1.Columns.Item("Column5").Visible = True
         Else
             Grid1.Rows.Add(intK, strTO, sngD, sngR1, Format(sngS, "######"), Format(sngOL, "#####"))
-            Grid1.Columns.Item("column5").Visible = False
+            Grid1.Columns.Item("Column5").Visible = False
             ' Hiding the 70-wide Straight Length column narrows the grid from 541 to 471.
             Grid1.Width = 471
         End If

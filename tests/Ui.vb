@@ -48,6 +48,12 @@ Module Ui
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(label, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>The grid's rows as the user reads them, cells joined by spaces, the new-row line left out.</summary>
+    Function Rows(grid As DataGridView) As List(Of String)
+        Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(
+            Function(r) String.Join(" ", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) Convert.ToString(c.Value)))).ToList()
+    End Function
+
     Function Click(button As Button, ParamArray replies() As String) As List(Of String)
         Return Answering(AddressOf button.PerformClick, replies)
     End Function
