@@ -50,16 +50,21 @@ Public Class Form8Tests
     Public Sub NegativeStraightRestartsTheInput()
         f.optG1.PerformClick()
         f.cbo1.Text = "60 Kg 1 in 12 CFH (ORDY-W)"
-        Sidings("4725")
-        f.txtR.Text = "800000"
-        Assert.Equal({"Change Track centre?"}, Ui.Click(f.btnCompute))
-        Assert.Equal({"M.L.  SJm 0 0 P  0 HCm  0 --- ---"}, Ui.Rows(f.Grid1))
-        Assert.False(f.txtD.ReadOnly)
-        Assert.Equal("D1", f.txtD1.Text)
-        f.txtD.Text = "4725"
-        Ui.Click(f.btnD, "OK")
+        ' First an inner siding too close for two turnouts, then the last one too close for its curve.
+        Sidings("3000", "4725")
+        For Each r In {"400000", "800000"}
+            f.txtR.Text = r
+            Assert.Equal({"Change Track centre?"}, Ui.Click(f.btnCompute))
+            Assert.Equal({"M.L.  SJm 0 0 P  0 HCm  0 --- ---"}, Ui.Rows(f.Grid1))
+            Assert.False(f.txtD.ReadOnly)
+            Assert.Equal("D1", f.txtD1.Text)
+            For Each d In {"4725", "4725"}
+                f.txtD.Text = d
+                Ui.Click(f.btnD, "OK")
+            Next
+        Next
         f.txtR.Text = "400000"
         Ui.Click(f.btnCompute)
-        Assert.Equal("D1 4725 TP1 57079 3343 P1 73659 4725 TP2 90297 4725 S1 16281", Ui.Rows(f.Grid1).Last())
+        Assert.Equal("D2 4725 TP1 113779 8068 P2 130359 9450 TP2 146997 9450 S2 16281", Ui.Rows(f.Grid1).Last())
     End Sub
 End Class

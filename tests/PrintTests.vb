@@ -1,3 +1,4 @@
+Imports System.Drawing
 Imports System.IO
 Imports Layout_Calculations.My
 
@@ -18,6 +19,8 @@ Public Class PrintTests
         f.cbo1.Text = "60 Kg 1 in 12 CFH (ORDY-W)"
         f.optT1.PerformClick()
         Ui.Click(f.btnCompute)
+        ' Print copies the form from the screen, so the form is moved where the screen holds it whole.
+        f.Location = New Point(0, 0)
         Application.DoEvents()
         Assert.Single(Ui.Click(f.btnPrint, "OK"))
         Dim waited = Stopwatch.StartNew()
