@@ -376,7 +376,7 @@ Public Class Form5
         txtModK.Visible = False
         txtTrcent.Text = ""
         lblTrcent.ForeColor = Color.Black
-        txtRadius.Text = " "
+        txtRadius.Text = ""
         txtT1.Text = ""
         txtT2.Text = ""
         txtX.Text = ""

@@ -354,6 +354,7 @@ Public Class Form6
         txtKm.ReadOnly = False
         txtTrcent.ReadOnly = False
         txtS.ReadOnly = False
+        txtRm.ReadOnly = False
         txtS.Text = ""
         txtS.Visible = False
         lblS.Visible = False

@@ -113,6 +113,7 @@ Public Class Form8
                             txtD.Focus()
                             txtD.ReadOnly = False
                             btnD.Enabled = True
+                            btnCompute.Enabled = False
                             intN = 1
                             Grid1.RowCount = 0
                             Grid1.Rows.Add("M.L.", "", "SJm", "0", "0", "P", "", "0", "HCm", "", "0", "---", "---")
@@ -146,6 +147,7 @@ Public Class Form8
                         txtD.Focus()
                         txtD.ReadOnly = False
                         btnD.Enabled = True
+                        btnCompute.Enabled = False
                         intN = 1
                         Grid1.RowCount = 0
                         Grid1.Rows.Add("M.L.", "", "SJm", "0", "0", "P", "", "0", "HCm", "", "0", "---", "---")

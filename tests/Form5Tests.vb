@@ -49,6 +49,18 @@ Public Class Form5Tests
     End Sub
 
     <Fact>
+    Public Sub ResetLeavesTheRadiusToBeEnteredAgain()
+        Compute(f.optT1, "52 Kg 1 in 8.5 SLH/CFH (CMS-W)", "4700", "400000")
+        f.btnReset.PerformClick()
+        f.optG1.PerformClick()
+        f.cbo1.Text = "52 Kg 1 in 8.5 SLH/CFH (CMS-W)"
+        f.optT1.Checked = True
+        f.txtTrcent.Text = "4700"
+        Assert.Equal({"Radius value not entered"}, Ui.Click(f.btnCompute))
+        Assert.Equal("", f.txtX.Text)
+    End Sub
+
+    <Fact>
     Public Sub TransferKeepsTrialsAndResetClearsThem()
         Compute(f.optT1, "60 Kg 1 in 12 CFH (ORDY-W)", "4725", "400000")
         Ui.Click(f.btnFI, "Yes")

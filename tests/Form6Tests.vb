@@ -48,6 +48,7 @@ Public Class Form6Tests
         Assert.Equal({"Do you want to continue?"}, Compute(f.optT3, "500000", "Yes"))
         Assert.Equal({"234427", "83416"}, {f.txtRL.Text, f.txtX.Text})
         f.btnReset.PerformClick()
+        Assert.False(f.txtRm.ReadOnly)
         f.optG1.PerformClick()
         f.cbo1.Text = "60 Kg 1 in 12 CFH (ORDY-W)"
         f.txtTrcent.Text = "5300"

@@ -57,6 +57,7 @@ Public Class Form8Tests
             Assert.Equal({"Change Track centre?"}, Ui.Click(f.btnCompute))
             Assert.Equal({"M.L.  SJm 0 0 P  0 HCm  0 --- ---"}, Ui.Rows(f.Grid1))
             Assert.False(f.txtD.ReadOnly)
+            Assert.False(f.btnCompute.Enabled)
             Assert.Equal("D1", f.txtD1.Text)
             For Each d In {"4725", "4725"}
                 f.txtD.Text = d
