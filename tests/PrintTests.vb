@@ -12,7 +12,9 @@ Public Class PrintTests
     Public Sub PrintWritesTheComputedFormToAPdf()
         Dim folder = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Directory.CreateDirectory(folder)
-        Dim before = Directory.GetFiles(folder, "*.pdf").Length
+        ' A new CUPS numbers its jobs from 1 again and may write over an older PDF, so a new write is looked for.
+        Dim started = DateTime.Now.AddSeconds(-1)
+        Dim printed = Function() Directory.GetFiles(folder, "*.pdf").Count(Function(p) File.GetLastWriteTime(p) >= started)
         Ui.Open(1, 1)
         Dim f = MyProject.Forms.Form4
         f.optG1.PerformClick()
@@ -24,10 +26,10 @@ Public Class PrintTests
         Application.DoEvents()
         Assert.Single(Ui.Click(f.btnPrint, "OK"))
         Dim waited = Stopwatch.StartNew()
-        While Directory.GetFiles(folder, "*.pdf").Length = before AndAlso waited.Elapsed.TotalSeconds < 30
+        While printed() = 0 AndAlso waited.Elapsed.TotalSeconds < 30
             Threading.Thread.Sleep(200)
         End While
-        Assert.Equal(before + 1, Directory.GetFiles(folder, "*.pdf").Length)
+        Assert.Equal(1, printed())
         Assert.True(f.Visible)
     End Sub
 End Class
