@@ -60,7 +60,7 @@ Public Class Form16
             Grid1.Rows.Add(New Object() {"90R", "1 in 16 W", "C.F.H", 20922, 30750, 844, 26842, _
                      3882, "", "RDSO/T-67"})
             Grid1.Rows.Add(New Object() {"90R", "1 in 20 W", "C.F.H", 24664, 38118, 844, 33540, _
-                     2559, "", "RDSO/T-98"})
+                     4578, "", "RDSO/T-98"})
             Grid1.Rows.Add(New Object() {"", "", "", "", "", "", "", "", "", ""})                      'put a blank row
             Grid1.Rows.Add(New Object() {"52 KG", "1 in 8.5 CMS", "S.L.H", 12000, 17418, 840, 14295, _
                     3123, "", "TA-20122 & TA-20804"})
@@ -78,13 +78,13 @@ Public Class Form16
                     3815, "", "TA-5044(M),TA-2020184 etc."})
             Grid1.Rows.Add(New Object() {"90R", "1 in 12 CMS", "C.F.H", 16953, 23962, 1500, 20147, _
                     3815, "", "TA-20125 & TA-20839"})
-            Grid1.Rows.Add(New Object() {"52 KG", "1 in 16 CMS", "C.F.H", 20922, 31447, 844, 20147, _
+            Grid1.Rows.Add(New Object() {"52 KG", "1 in 16 CMS", "C.F.H", 20922, 31447, 844, 26842, _
                      4605, "", "TA-20141 & TA-20828"})
             Grid1.Rows.Add(New Object() {"52 KG", "1 in 16(HS) CMS", "C.F.H", 22693, 31447, 850, 26842, _
                      4605, "", "RDSO/T-403"})
             Grid1.Rows.Add(New Object() {"90R", "1 in 16 CMS", "C.F.H", 20922, 31421, 844, 26842, _
                      4579, "", "TA-20138 & TA-20813"})
-            Grid1.Rows.Add(New Object() {"90R", "1 in 20 CMS", "C.F.H", 24664, 39470, 844, 26842, _
+            Grid1.Rows.Add(New Object() {"90R", "1 in 20 CMS", "C.F.H", 24664, 39470, 844, 33540, _
                      5930, "", "TA-20122 & TA-20804"})
             Grid1.Rows.Add(New Object() {"", "", "", "", "", "", "", "", "", ""})                      'put a blank row
             ' These DFC rows fill all ten cells, K(Modified) included.
@@ -114,7 +114,7 @@ Public Class Form16
                     "", "RDSO/T-386"})
             Grid1.Rows.Add(New Object() {"60R", "1 in 8.5 CMS", "S.L.H", 7986, 10360, 840, 8529, 1831, _
                     "", "RDSO/T-379"})
-            Grid1.Rows.Add(New Object() {"60R", "1 in 8.5 CMS", "C.F.H", 7986, 10360, 15000, 8529, 1831, _
+            Grid1.Rows.Add(New Object() {"60R", "1 in 8.5 CMS", "C.F.H", 7986, 10360, 1500, 8529, 1831, _
                     "", "RDSO/T-372"})
             Grid1.Rows.Add(New Object() {"75R", "1 in 12 CMS", "S.F.H", 11287, 14321, 1500, 12021, 2300, _
                     "", "RDSO/T-394"})
@@ -124,7 +124,7 @@ Public Class Form16
                    "", "RDSO/T-367"})
             Grid1.Rows.Add(New Object() {"60R", "1 in 12 CMS", "Partly C.F.H", 11287, 14296, 1500, 12021, 2275, _
                   "", "RDSO/T-423"})
-            Grid1.Rows.Add(New Object() {"75R", "1 in 16 CMS", "C.F.H", 12309, 19054, 844, 160151, 3039, _
+            Grid1.Rows.Add(New Object() {"75R", "1 in 16 CMS", "C.F.H", 12309, 19054, 844, 16015, 3039, _
                   "", "RDSO/T-189"})
             Grid1.Rows.Add(New Object() {"52Kg", "1 in 12 PSC CMS", "Partly C.F.H", 11287, 14489, 1500, 12021, _
                     2468, "", "T-6450"})
@@ -139,12 +139,12 @@ Public Class Form16
             Grid1.Rows.Add(New Object() {"75R", "1 in 8.5 W", "C.F.H", 7986, 11632, 1500, 8529, _
                     3103, "", "TA-20451 & TA-21019"})
             Grid1.Rows.Add(New Object() {"60R", "1 in 8.5 W", "S.L.H", 7986, 11615, 840, 8529, _
-                   2086, "", "TA-20407 & TA-20460"})
+                   3086, "", "TA-20407 & TA-20460"})
             Grid1.Rows.Add(New Object() {"60R", "1 in 8.5 W", "C.F.H", 7986, 11615, 1500, 8529, _
-                    2086, "", "TA-20463 & TA-21007"})
+                    3086, "", "TA-20463 & TA-21007"})
             Grid1.Rows.Add(New Object() {"90R", "1 in 12 W", "Partly C.F.H", 11286, 15176, 1500, 12021, _
                     3155, "", "TA-20416"})
-            Grid1.Rows.Add(New Object() {"75R", "1 in 12 W", "S.F.H", 11287, 151666, 1500, 12021, _
+            Grid1.Rows.Add(New Object() {"75R", "1 in 12 W", "S.F.H", 11287, 15166, 1500, 12021, _
                     3145, "", "TA-20466"})
             Grid1.Rows.Add(New Object() {"75R", "1 in 12 W", "Partly C.F.H", 11287, 15166, 1500, 12021, _
                     3145, "", "TA-20401 & TA-21001"})
@@ -152,7 +152,7 @@ Public Class Form16
                     3122, "", "TA-20464 & TA-21016"})
             Grid1.Rows.Add(New Object() {"60R", "1 in 12 W", "Partly C.F.H", 11287, 15143, 1500, 12021, _
                     3122, "", "TA-21410 & TA-21010"})
-            Grid1.Rows.Add(New Object() {"60R", "1 in 16 W", "C.F.H", 123097, 19635, 844, 16015, _
+            Grid1.Rows.Add(New Object() {"60R", "1 in 16 W", "C.F.H", 12309, 19635, 844, 16015, _
                     3680, "", "TA-20486 & TA-21001"})
             Grid1.Visible = True
             ' The 24 MG rows need about 472 px at 18 px per row plus the 40 px header, so at 500

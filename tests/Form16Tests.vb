@@ -28,6 +28,16 @@ Public Class Form16Tests
         Assert.Equal("MG", f.lblG.Text)
     End Sub
 
+    ' Each figure agrees with its row: B = M + K, C.F.H has C = 1500, and the Form1 table's A.
+    <Fact>
+    Public Sub DimensionsAgreeWithTheirRows()
+        Dim grid = Open("Yes").Grid1
+        Dim cell = Function(row As Integer, column As Integer) Convert.ToString(grid.Rows(row).Cells(column).Value)
+        Assert.Equal({"4578", "26842", "33540"}, {cell(18, 7), cell(28, 6), cell(31, 6)})
+        grid = Open("No").Grid1
+        Assert.Equal({"1500", "16015", "3086", "3086", "15166", "12309"}, {cell(3, 5), cell(8, 6), cell(16, 7), cell(17, 7), cell(19, 4), cell(23, 3)})
+    End Sub
+
     <Fact>
     Public Sub ShowAndHideSwitchWhatIsVisible()
         Dim f = Open("Yes")
