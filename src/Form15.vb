@@ -48,9 +48,11 @@ Public Class Form15
                 If intY = vbYes Then
                     strY1 = InputBox("The maximum Number of sleepers that can be removed is 10 behind the crossing due to Prepositioned inserts ", _
                                      " give number of sleepers to be removed. ?", "10")
-                    intY1 = CInt(CSng(strY1))
+                    intY1 = CInt(Val(strY1))
                     ' Caps the count at 10. The prompt states that no more than 10 can be removed.
+                    ' Val gives 0 for a cancelled prompt or text with no number, and none is removed.
                     If intY1 > 10 Then intY1 = 10
+                    If intY1 < 1 Then intY1 = 0 : StrConc = "Keep All Long Sleepers"
                     sngK = sngK - (intY1 * 550)
                     If intY1 = 1 Then StrConc = " Remove 1 Sleeper Sl No 83 "
                     If intY1 = 2 Then StrConc = " Remove 2 Sleepers Sl No 83,82 "
@@ -75,8 +77,9 @@ Public Class Form15
                 If intY = vbYes Then
                     strY1 = InputBox("The maximum Number of sleepers that can be removed is 10 behind the crossing due to Prepositioned inserts ", _
                                      " give number of sleepers to be removed. ?", "10")
-                    intY1 = CInt(CSng(strY1))
+                    intY1 = CInt(Val(strY1))
                     If intY1 > 10 Then intY1 = 10
+                    If intY1 < 1 Then intY1 = 0 : StrConc = "Keep All Long Sleepers"
                     sngK = sngK - (intY1 * 550)
                     If intY1 = 1 Then StrConc = " Remove 1 Sleeper Sl No 83 "
                     If intY1 = 2 Then StrConc = " Remove 2 Sleepers Sl No 83,82 "
@@ -211,18 +214,20 @@ Public Class Form15
         PDG1.PrinterSettings = PrintDocument1.PrinterSettings
         If PDG1.ShowDialog = Windows.Forms.DialogResult.OK Then
             PrintDocument1.PrinterSettings = PDG1.PrinterSettings
+            PrintDocument1.Print()
         End If
-        ' This runs whether or not the dialog was cancelled.
-        PrintDocument1.Print()
     End Sub
     Private Sub CaptureScreen()
         Dim myGraphics As Graphics = Me.CreateGraphics()
         Dim s As Size = Me.Size
+        If Memoryimage IsNot Nothing Then Memoryimage.Dispose()
         Memoryimage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(Memoryimage)
         ' Copies whatever is on screen over the form's bounds, including the border and any window
         ' on top of it.
         memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
     Private Sub printDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         e.Graphics.DrawImage(Memoryimage, 0, 0)

@@ -54,9 +54,9 @@ Public Class Form8
             Else
                 If optG2.Checked = True Then strTO = cbo2.Text
             End If
-            ' Both combo boxes still showing their placeholder text means no turnout has been
-            ' chosen.
-            If cbo1.Text = "Rail and Type of Crossing" And cbo2.Text = "Rail and Type of Crossing" Then
+            ' The chosen gauge's combo box still showing its placeholder text means no turnout
+            ' has been chosen.
+            If (txtGauge.Text = "Broad Gauge" And cbo1.Text = "Rail and Type of Crossing") Or (txtGauge.Text = "Meter Gauge" And cbo2.Text = "Rail and Type of Crossing") Then
                 intP2 = MsgBox("Select Type of crossing !", Microsoft.VisualBasic.MsgBoxStyle.OkOnly, "Type of Crossing not selected")
             Else
                 If txtR.Text = "" Then
@@ -272,18 +272,22 @@ Public Class Form8
     Private Sub btnPrint_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnPrint.Click
         CaptureScreen()
         PDG1.PrinterSettings = PrintDocument1.PrinterSettings
-        ' Printing goes ahead even if the dialog is cancelled, using the settings it already had.
-        If PDG1.ShowDialog() = DialogResult.OK Then PrintDocument1.PrinterSettings = PDG1.PrinterSettings
-        PrintDocument1.Print()
+        If PDG1.ShowDialog() = DialogResult.OK Then
+            PrintDocument1.PrinterSettings = PDG1.PrinterSettings
+            PrintDocument1.Print()
+        End If
     End Sub
     Private Sub CaptureScreen()
         ' The print image is copied from the screen area under the form, so anything covering the
         ' form is printed too.
         Dim myGraphics As Graphics = Me.CreateGraphics()
         Dim s As Size = Me.Size
+        If Memoryimage IsNot Nothing Then Memoryimage.Dispose()
         Memoryimage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim momeryGraphics As Graphics = Graphics.FromImage(Memoryimage)
         momeryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
+        momeryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
     Private Sub printDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         e.Graphics.DrawImage(Memoryimage, 0, 0)
@@ -293,6 +297,10 @@ Public Class Form8
         lblTime.Text = Date.Now
     End Sub
     Private Sub btnGO_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnGO.Click
+        If Val(txtNS.Text) > 20 Then
+            MsgBox("Give Number of Sidings up to 20 !", Microsoft.VisualBasic.MsgBoxStyle.OkOnly, "Number of Sidings more than 20")
+            Exit Sub
+        End If
         intNS = Val(txtNS.Text)
         txtNS.ReadOnly = True
         btnGO.Enabled = False

@@ -36,9 +36,8 @@ Public Class Form9
             intP(1) = MsgBox("Select Gauge !", , "Gauge not selected")
             Exit Sub
         End If
-        ' Only the combo for the chosen gauge is visible. This check passes if either combo has a
-        ' selection.
-        If cbo1.Text = "Rail and Type of Crossing" And cbo2.Text = "Rail and Type of Crossing" Then
+        ' Only the combo for the chosen gauge is visible, and only that one is checked.
+        If (txtG.Text = "Broad Gauge" And cbo1.Text = "Rail and Type of Crossing") Or (txtG.Text = "Meter Gauge" And cbo2.Text = "Rail and Type of Crossing") Then
             intP(2) = MsgBox("Select Type of crossing !", , "Type of Crossing not selected")
             Exit Sub
         End If
@@ -52,6 +51,10 @@ Public Class Form9
         End If
         If txtN1.Text = "" Then
             intP(5) = MsgBox("Give Number of Lines  !", , "Number of Lines not given")
+            Exit Sub
+        End If
+        If Val(txtN1.Text) > 20 Then
+            intP(5) = MsgBox("Give Number of Lines up to 20 !", , "Number of Lines more than 20")
             Exit Sub
         End If
 
@@ -106,7 +109,7 @@ Public Class Form9
         sngSJY(1) = sngPY(1) - sngA * Sin(sngPHI)   'Coordinate of SJ1(m)  wrt SJ0(m) Y-coordinate
         sngTPX(1) = sngPX(1) + (sngB + sngT) * Cos(sngPHI - sngF) + sngT          'Coordinate of TP1(m)  wrt SJ0(m) X-coordinate
         sngTPY(1) = sngDMin                     'Coordinate of TP1(m)  wrt SJ0(m) Y-coordinate
-        ' intN1 must be between 1 and 20, since the arrays stop at index 20. Intermediate lines
+        ' intN1 is at most 20, since the arrays stop at index 20. Intermediate lines
         ' exist only when intN1 is 3 or more.
         For intI = 2 To intN1 - 1
             ' Each intermediate P moves D in Y and D / tan(PHI) in X, so all P points lie on one
@@ -181,10 +184,10 @@ Public Class Form9
             optG1.Enabled = False
         End If
 
-        ' InputBox returns "" when cancelled, which skips the revision. The default offered is
-        ' twice D.
+        ' InputBox returns "" when cancelled, which, like a reply that is no number, skips the
+        ' revision. The default offered is twice D.
         strD1 = InputBox("Give the Desired Value of Track centre for increasingDmin", "Do You want to increase the track centre to First line taking off from Main line?", 2 * sngD)
-        If strD1 <> "" Then
+        If IsNumeric(strD1) Then
             Revise_D1()
         End If
     End Sub
@@ -217,17 +220,20 @@ Public Class Form9
         PDG1.PrinterSettings = PrintDocument1.PrinterSettings
         If PDG1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             PrintDocument1.PrinterSettings = PDG1.PrinterSettings
+            PrintDocument1.Print()
         End If
-        PrintDocument1.Print()
     End Sub
     Private Sub CaptureScreen()     'To print the  screen
         Dim mygraphics As Graphics = Me.CreateGraphics()
         Dim s As Size = Me.Size
+        If Memoryimage IsNot Nothing Then Memoryimage.Dispose()
         Memoryimage = New Bitmap(s.Width, s.Height, mygraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(Memoryimage)
         ' This copies whatever is on screen over the form's area, so any window covering the form
         ' is printed too.
         memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
+        memoryGraphics.Dispose()
+        mygraphics.Dispose()
     End Sub
     Private Sub printDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         ' Memoryimage is filled by CaptureScreen, which btnPrint_Click calls before Print.
@@ -253,7 +259,7 @@ Public Class Form9
     Private Sub Revise_D1()
         lblS.Visible = True
         txtS.Visible = True
-        ' A non-numeric reply fails here, because the string is converted to Single.
+        ' Only a numeric reply gets here, so the string converts to Single.
         sngD1 = strD1
         ' This slides every line along the ladder so the first line sits D1 from the main line.
         ' For example, D1 - Dmin = 1000 at PHI = 30° gives S = 2000, a shift of 1732 in X and 1000

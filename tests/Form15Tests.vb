@@ -20,6 +20,18 @@ Public Class Form15Tests
         Assert.Equal({"4824", "39820", "115371", "149349"}, {f.txtT.Text, f.txtS.Text, f.txtX.Text, f.txtOL.Text})
         Assert.Equal({"Keep All Long Sleepers", "28412"}, {f.txtConc.Text, f.txtModK.Text})
         Assert.True(f.txtConc.Visible)
+        Assert.False(Ui.Prints(f.btnPrint, f.PrintDocument1, "Cancel"))
+    End Sub
+
+    ' Cancelling the count asked after Yes removes no sleeper.
+    <Theory>
+    <InlineData("60Kg", "28412")>
+    <InlineData("52Kg", "28414")>
+    Public Sub CancelledSleeperCountRemovesNone(rail As String, modifiedK As String)
+        f.cbo1.Text = rail
+        f.txtD1.Text = "5300" : f.txtD2.Text = "6000"
+        Ui.Click(f.btnCompute, "Yes", "|Cancel")
+        Assert.Equal({"Keep All Long Sleepers", modifiedK}, {f.txtConc.Text, f.txtModK.Text})
     End Sub
 
     <Fact>

@@ -23,6 +23,7 @@ Public Class Form9Tests
         Assert.EndsWith("P1 70643 5239 TP1 107615 6230", rows(1))
         Assert.StartsWith("Line3   P3 160513 15680 ", rows(3))
         Assert.False(f.txtS.Visible)
+        Assert.False(Ui.Prints(f.btnPrint, f.PrintDocument1, "Cancel"))
     End Sub
 
     <Fact>
@@ -35,6 +36,14 @@ Public Class Form9Tests
     End Sub
 
     <Fact>
+    Public Sub RevisedTrackCentreThatIsNoNumberLeavesTheLines()
+        Ui.Click(f.btnCompute, "abc|OK")
+        Assert.Equal("6230", f.txtDmin.Text)
+        Assert.False(f.txtS.Visible)
+        Assert.EndsWith("P1 70643 5239 TP1 107615 6230", Ui.Rows(f.Grid1)(1))
+    End Sub
+
+    <Fact>
     Public Sub MissingInputGivesItsMessage()
         f.txtN1.Text = ""
         Assert.Equal({"Number of Lines not given"}, Ui.Click(f.btnCompute))
@@ -43,6 +52,9 @@ Public Class Form9Tests
         f.txtR.Text = ""
         Assert.Equal({"Radius of connecting curve not given"}, Ui.Click(f.btnCompute))
         f.cbo1.Text = "Rail and Type of Crossing"
+        Assert.Equal({"Type of Crossing not selected"}, Ui.Click(f.btnCompute))
+        ' A turnout picked for the other gauge is no selection.
+        f.cbo2.Text = "75 R 1 in 12 SFH/CFH (ORDY-W)"
         Assert.Equal({"Type of Crossing not selected"}, Ui.Click(f.btnCompute))
         Assert.Empty(Ui.Rows(f.Grid1))
     End Sub

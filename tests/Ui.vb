@@ -58,6 +58,23 @@ Module Ui
         Return Answering(AddressOf button.PerformClick, replies)
     End Function
 
+    ''' <summary>Clicks Print, answers its dialog with reply and tells whether the document began
+    ''' to print; the print itself is cancelled, so nothing reaches the printer.</summary>
+    Function Prints(print As Button, document As System.Drawing.Printing.PrintDocument, reply As String) As Boolean
+        Dim began = False
+        Dim handler As System.Drawing.Printing.PrintEventHandler = Sub(s, e)
+                                                                       began = True
+                                                                       e.Cancel = True
+                                                                   End Sub
+        AddHandler document.BeginPrint, handler
+        ' Print copies the form from the screen, so the form is moved where the screen holds it whole.
+        print.FindForm().Location = New System.Drawing.Point(0, 0)
+        Application.DoEvents()
+        Click(print, reply)
+        RemoveHandler document.BeginPrint, handler
+        Return began
+    End Function
+
     Private Sub answerer_Tick(sender As Object, e As EventArgs) Handles answerer.Tick
         Dim top = Application.OpenForms(Application.OpenForms.Count - 1)
         If Not top.Modal Then Return
