@@ -104,12 +104,14 @@ Public Class Form1
                     ' MsgBox returns 6 for Yes.
                     If intY = 6 Then ' yes
                         strY1 = InputBox("The maximum Number of sleepers that can be removed is 10 behind the crossing due to Prepositioned inserts ", " give number of sleepers to be removed. ?", "10")
-                        ' The text goes through CSng first so a decimal entry converts. CInt then
-                        ' rounds half to even, so "2.5" gives 2 and "3.5" gives 4.
-                        intY1 = CInt(CSng(strY1))
-                        ' Only the upper bound is capped. At the cap, sngK = 8301 - 10 * 550 =
+                        ' Val reads the leading number and gives 0 for a cancelled prompt or text
+                        ' with no number. CInt then rounds half to even, so "2.5" gives 2 and "3.5"
+                        ' gives 4.
+                        intY1 = CInt(Val(strY1))
+                        ' The count is held between 0 and 10. At the cap, sngK = 8301 - 10 * 550 =
                         ' 2801.
                         If (intY1 > 10) Then intY1 = 10 ' check max numbers
+                        If (intY1 < 1) Then intY1 = 0 : strConc = "Keep All Long Sleepers" ' none removed
                         ' Each removed sleeper shortens sngK by 550. For example, 4 sleepers give
                         ' 8301 - 2200 = 6101.
                         sngK = sngK - (intY1 * 550)
@@ -135,8 +137,9 @@ Public Class Form1
                         strY1 = InputBox("The maximum Number of sleepers that can be removed is 10 behind the crossing due to Prepositioned inserts ", " give number of sleepers to be removed. ?", "10")
                         ' This works the same way as the 60 Kg case. The cap is 10 at 550 each, so
                         ' 8303 - 5500 = 2803.
-                        intY1 = CInt(CSng(strY1))
+                        intY1 = CInt(Val(strY1))
                         If (intY1 > 10) Then intY1 = 10 ' check max numbers
+                        If (intY1 < 1) Then intY1 = 0 : strConc = "Keep All Long Sleepers" ' none removed
                         sngK = sngK - (intY1 * 550)
                         If (intY1 = 1) Then strConc = " Remove 1 Sleeper Sl No 83 "
                         If (intY1 = 2) Then strConc = " Remove 2 Sleepers Sl No 83,82 "
@@ -204,8 +207,9 @@ Public Class Form1
                         strY1 = InputBox("The maximum Number of sleepers that can be removed is 6 behind the crossing due to Prepositioned inserts ", " give number of sleepers to be removed. ?", "6")
                         ' For 1 in 8.5 the cap is 6 at 550 each. At the cap, sngK = 5516 - 3300 =
                         ' 2216.
-                        intY1 = CInt(CSng(strY1))
+                        intY1 = CInt(Val(strY1))
                         If (intY1 > 6) Then intY1 = 6 ' check max numbers
+                        If (intY1 < 1) Then intY1 = 0 : strConc = "Keep all long Concrete sleepers" ' none removed
                         sngK = sngK - (intY1 * 550)
                         ' Numbering starts at 54, so n sleepers covers 54 down to 55 - n.
                         If (intY1 = 1) Then strConc = " Remove 1 Sleeper Sl No 54 "
@@ -233,8 +237,9 @@ Public Class Form1
                     If intY = 6 Then ' yes
                         strY1 = InputBox("The maximum Number of sleepers that can be removed is 15 behind the crossing due to Prepositioned inserts ", " give number of sleepers to be removed. ?", "15")
                         ' For 1 in 16 the cap is 15 sleepers.
-                        intY1 = CInt(CSng(strY1))
+                        intY1 = CInt(Val(strY1))
                         If (intY1 > 15) Then intY1 = 15 ' check max numbers
+                        If (intY1 < 1) Then intY1 = 0 : strConc = "Keep  All long Concerte Sleepers" ' none removed
                         ' The allowance here is 600 per sleeper. At the cap, sngK = 12764 - 15 *
                         ' 600 = 3764.
                         sngK = sngK - (intY1 * 600)
@@ -276,8 +281,9 @@ Public Class Form1
                     If intY = 6 Then ' yes
                         strY1 = InputBox("The maximum Number of sleepers that can be removed is 10 behind the crossing due to Prepositioned inserts ", " give number of sleepers to be removed. ?", "15")
                         ' The clamp below is 15 and the default entry is "15".
-                        intY1 = CInt(CSng(strY1))
+                        intY1 = CInt(Val(strY1))
                         If (intY1 > 15) Then intY1 = 15 ' check max numbers
+                        If (intY1 < 1) Then intY1 = 0 : strConc = "Keep  All long Concerte Sleepers" ' none removed
                         ' The allowance here is 610 per sleeper. At the cap, sngK = 13700 - 15 *
                         ' 610 = 4550.
                         sngK = sngK - (intY1 * 610)

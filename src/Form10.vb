@@ -207,9 +207,11 @@ Public Class Form10
                                 Exit Sub
                             Else
                                 ' A1 is the cosine of PHI and has to lie between -1 and 1 for Acos
-                                ' to return a real angle.
+                                ' to return a real angle. Outside it PHI is taken as 0, so T comes
+                                ' out negative and the check below refuses it.
                                 sngA1 = (sngR1 * Math.Cos(sngF) + sngB * Math.Sin(sngF) - 0.5 * sngD) / sngR1
                                 sngPHI = Math.Acos(sngA1)
+                                If Single.IsNaN(sngPHI) Then sngPHI = 0
                                 ' The angle is split into whole degrees, whole minutes and seconds
                                 ' with a decimal. For example, 4.7636 degrees gives 4, 45 and
                                 ' about 49.0.
@@ -276,8 +278,11 @@ Public Class Form10
                                 sngK1 = sngS / (2 * sngR1)
                                 sngPSI = Math.Atan(sngK1)
                                 sngK2 = (2 * (sngR1 * Math.Cos(sngF) + sngB * Math.Sin(sngF)) - sngD) * Math.Sin(sngPSI) / sngS
-                                ' K2 must lie between -1 and 1 for Acos to return a real angle.
+                                ' K2 must lie between -1 and 1 for Acos to return a real angle, and a
+                                ' zero straight makes it 0/0. With no angle PHI is taken as 0, so T
+                                ' comes out negative and the check below refuses it.
                                 sngPHI = Math.Acos(sngK2) - sngPSI
+                                If Single.IsNaN(sngPHI) Then sngPHI = 0
                                 sngPHI1 = sngPHI * 180 / 3.14159265358979
                                 intDeg = Int(sngPHI1)
                                 sngMin = 60 * (sngPHI1 - intDeg)
@@ -344,10 +349,10 @@ Public Class Form10
                         btnCompute.Enabled = False
                         btnPrint.Enabled = True
                         btnFI.Visible = True
-                        ' This reads Form1.intY directly, not the local intY copy. For these two
-                        ' codes the Transfer button is hidden, so the trial cannot go into the
-                        ' summary. The value shown is M + K, the same sum as B.
-                        If Form1.intY = 6 Or Form1.intY = 7 Then
+                        ' intY is copied from Form1 only for a listed turnout. For these two codes
+                        ' the Transfer button is hidden, so the trial cannot go into the summary.
+                        ' The value shown is M + K, the same sum as B.
+                        If intY = 6 Or intY = 7 Then
                             txtModK.Visible = True
                             lblModK.Visible = True
                             txtConc.Visible = True
@@ -481,9 +486,12 @@ Public Class Form10
     Private Sub CaptureScreen()
         Dim myGraphics As Graphics = Me.CreateGraphics()
         Dim s As Size = Me.Size
+        If Memoryimage IsNot Nothing Then Memoryimage.Dispose()
         Memoryimage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(Memoryimage)
         memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
     Private Sub printDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         ' The image is drawn at the page origin without scaling.

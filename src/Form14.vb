@@ -165,8 +165,8 @@ Public Class Form14
                     optG1.Enabled = False
                 End If
                 ' The B value and the Form1.strConc note are shown only when Form1 set intY to 6
-                ' or 7.
-                If Form1.intY = 6 Or Form1.intY = 7 Then
+                ' or 7 for this turnout; an other type leaves intY at 0.
+                If intY = 6 Or intY = 7 Then
                     txtModK.Visible = True
                     lblModK.Visible = True
                     txtConc.Visible = True
@@ -225,11 +225,14 @@ Public Class Form14
     Private Sub CaptureScreen()
         Dim myGraphics As Graphics = Me.CreateGraphics()
         Dim s As Size = Me.Size
+        If MemoryImage IsNot Nothing Then MemoryImage.Dispose()
         MemoryImage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(MemoryImage)
         ' This copies whatever is on screen at the form's bounds, including any window lying over
         ' it.
         memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
     Private Sub printDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         e.Graphics.DrawImage(MemoryImage, 0, 0)

@@ -377,11 +377,14 @@ Public Class Form4
     Private Sub CaptureScreen()
         Dim myGraphics As Graphics = Me.CreateGraphics()
         Dim s As Size = Me.Size
+        If Memoryimage IsNot Nothing Then Memoryimage.Dispose()
         Memoryimage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(Memoryimage)
         ' This copies screen pixels at the form's position, so any window covering the form is
         ' printed too.
         memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
     Private Sub printDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         ' The image is drawn unscaled at the page origin. Memoryimage is set only by

@@ -116,7 +116,7 @@ Public Class Form5
             Exit Sub
         End If
 
-        If cbo1.Text = "Rail and Type of Crossing" And cbo2.Text = "Rail and Type of Crossing" Then 'Checking for the rail and type of crossing
+        If (txtGauge.Text = "Broad Gauge" And cbo1.Text = "Rail and Type of Crossing") Or (txtGauge.Text = "Meter Gauge" And cbo2.Text = "Rail and Type of Crossing") Then 'Checking for the rail and type of crossing
             intP(4) = MsgBox("Select Type of crossing !", MsgBoxStyle.OkOnly, "Type of Crossing not selected")
             Exit Sub
         End If
@@ -124,7 +124,7 @@ Public Class Form5
             intP(5) = MsgBox("Select connection Type !", MsgBoxStyle.OkOnly, "Connection Type not selected")
             Exit Sub
         End If
-        If optT3.Checked = True And txtS.Text = "" Then 'Giving a value for straight when required
+        If optT3.Checked = True And Val(txtS.Text) = 0 Then 'Giving a value for straight when required
             intP(6) = MsgBox("Give value of Straight !", MsgBoxStyle.OkOnly, "Value of straight not given")
             Exit Sub
         End If
@@ -289,9 +289,8 @@ Public Class Form5
         txtRadius.ReadOnly = True
         btnFI.Visible = True
 
-        ' This tests Form1.intY rather than the local intY. On the "other type" path it holds
-        ' whatever the last Turn_out_details call left.
-        If Form1.intY = 6 Or Form1.intY = 7 Then ' Displaying Values K and M for  50 and 52 kg 12 Sleeper
+        ' intY is copied from Form1 only for a listed turnout; the "other type" path leaves it 0.
+        If intY = 6 Or intY = 7 Then ' Displaying Values K and M for  50 and 52 kg 12 Sleeper
             txtModK.Visible = True
             lblModK.Visible = True
             txtConc.Visible = True
@@ -329,18 +328,22 @@ Public Class Form5
         ' image.
         CaptureScreen()
         PDG1.PrinterSettings = PrintDocument1.PrinterSettings
-        ' If the dialog is cancelled, printing still goes ahead with the earlier settings.
-        If PDG1.ShowDialog = Windows.Forms.DialogResult.OK Then PrintDocument1.PrinterSettings = PDG1.PrinterSettings
-        PrintDocument1.Print()
+        If PDG1.ShowDialog = Windows.Forms.DialogResult.OK Then
+            PrintDocument1.PrinterSettings = PDG1.PrinterSettings
+            PrintDocument1.Print()
+        End If
     End Sub
     Private Sub CaptureScreen()
         Dim myGraphics As Graphics = Me.CreateGraphics()
         Dim s As Size = Me.Size
+        If Me.Memoryimage IsNot Nothing Then Me.Memoryimage.Dispose()
         Me.Memoryimage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(Me.Memoryimage)
         ' Copies screen pixels at the form's position, so anything lying over the form is printed
         ' as well.
         memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
     ''' <summary>
     ''' Prints one page from the image made by CaptureScreen; btnPrint is the only caller and always

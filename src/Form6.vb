@@ -106,6 +106,8 @@ Public Class Form6
                 intP(3) = MsgBox("Enter Value of Turn in curve Radius !", , "Radius value not entered")
             ElseIf (txtGauge.Text = "Broad Gauge" And cbo1.Text = "Rail and Type of Crossing") Or (txtGauge.Text = "Meter Gauge" And cbo2.Text = "Rail and Type of Crossing") Then
                 intP(4) = MsgBox("Select Type of crossing !", , "Type of Crossing not selected")
+            ElseIf optT1.Checked = False And optT2.Checked = False And optT3.Checked = False Then
+                intP(5) = MsgBox("Select connection Type !", , "Connection Type not selected")
             Else
 
                 If txtGauge.Text = "Broad Gauge" Then
@@ -139,7 +141,8 @@ Public Class Form6
                 End If
 
                 ' sngRT is set only for N of 12, 8.5, 16 or 20 on Broad Gauge and 12, 8.5 or 16 on
-                ' Meter Gauge. For any other N it keeps its earlier value.
+                ' Meter Gauge. For any other N it stays 0 and the computation stops.
+                sngRT = 0
                 If strGauge = "Broad Gauge" Then
                     If sngN = 12 Then sngRT = 441360
                     If sngN = 8.5 Then sngRT = 232260
@@ -150,6 +153,10 @@ Public Class Form6
                     If sngN = 12 Then sngRT = 258310
                     If sngN = 8.5 Then sngRT = 130205
                     If sngN = 16 Then sngRT = 462400
+                End If
+                If sngRT = 0 Then
+                    intP(4) = MsgBox("Turnout Radius is known only for the listed Crossing numbers !", , "Turnout Radius not known")
+                    Exit Sub
                 End If
                 sngRm = Val(txtRm.Text)
 
@@ -255,12 +262,12 @@ Public Class Form6
                 ' Radii below the range that Con_Curve asks about are only reported here. The
                 ' results stay on screen.
                 If optG1.Checked Then
-                    If Math.Abs(sngRC) < 218000 Then
+                    If Math.Abs(sngRC) < 220000 Then
                         intP(6) = MsgBox("Radius of curvature too sharp", vbCritical, "connection not feasible")
                     End If
                 End If
                 If optG2.Checked Then
-                    If Math.Abs(sngRC) < 116000 Then
+                    If Math.Abs(sngRC) < 120000 Then
                         intP(7) = MsgBox("Radius of curvature too sharp", vbCritical, "connection not feasible")
                     End If
                 End If
@@ -383,8 +390,10 @@ Public Class Form6
         ' dialog opens, or the dialog would appear in the image.
         CaptureScreen()
         PDG1.PrinterSettings = PrintDocument1.PrinterSettings
-        If PDG1.ShowDialog() = Windows.Forms.DialogResult.OK Then PrintDocument1.PrinterSettings = PDG1.PrinterSettings
-        PrintDocument1.Print()
+        If PDG1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            PrintDocument1.PrinterSettings = PDG1.PrinterSettings
+            PrintDocument1.Print()
+        End If
     End Sub
 
     ''' <summary>
@@ -394,9 +403,12 @@ Public Class Form6
     Private Sub CaptureScreen()
         Dim myGraphics As Graphics = Me.CreateGraphics()
         Dim s As Size = Me.Size
+        If Memoryimage IsNot Nothing Then Memoryimage.Dispose()
         Memoryimage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(Memoryimage)
         memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
 
     ''' <summary>

@@ -50,6 +50,36 @@ Public Class Form10Tests
     End Sub
 
     <Fact>
+    Public Sub CurveWithNoRealAngleIsRefused()
+        ' A 1 m curve cannot join tracks 8 m apart: the cosine of PHI comes out below -1.
+        Assert.Equal({"Tangent length negative !"}, Compute(f.optT2, "8000", "1000"))
+        Assert.Equal("", f.txtX.Text)
+        f.btnReset.PerformClick()
+        ' A zero straight makes PSI and its sine zero, so PHI is 0/0.
+        Assert.Equal({"Solution not possible!"}, Compute(f.optT3, "8000", "400000", "0"))
+        Assert.Equal("", f.txtX.Text)
+    End Sub
+
+    <Fact>
+    Public Sub OtherTypeAfterAConcreteTurnoutShowsNoModifiedLength()
+        f.optG1.Checked = True
+        f.cbo1.Text = "60 Kg 1 in 12 CFH (CMS-CONC)"
+        f.optT1.Checked = True
+        f.txtTrcent.Text = "4725"
+        Ui.Click(f.btnCompute, "No")
+        Assert.True(f.txtModK.Visible)
+        f.btnReset.PerformClick()
+        f.optG1.Checked = True
+        Ui.ClickLabel(f.lblOther)
+        f.txtN.Text = "12" : f.txtA.Text = "16959" : f.txtM.Text = "20147" : f.txtK.Text = "3831"
+        f.optT1.Checked = True
+        f.txtTrcent.Text = "4725"
+        Ui.Click(f.btnCompute)
+        Assert.False(f.txtModK.Visible)
+        Assert.True(f.btnFI.Visible)
+    End Sub
+
+    <Fact>
     Public Sub MissingOrInfeasibleInputGivesItsMessage()
         Assert.Equal({"Infringement to SOD (Minimum Track centre to be > 4265 mm!)"}, Compute(f.optT2, "4000"))
         Assert.Equal("", f.txtTrcent.Text)

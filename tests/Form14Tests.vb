@@ -32,6 +32,21 @@ Public Class Form14Tests
     End Sub
 
     <Fact>
+    Public Sub OtherTypeAfterAConcreteTurnoutShowsNoModifiedLength()
+        f.cbo1.Text = "60 Kg 1 in 12 CFH (CMS-CONC)"
+        f.txtTrcent.Text = "5300"
+        Ui.Click(f.btnCompute, "No")
+        f.btnReset.PerformClick()
+        f.optG1.Checked = True
+        Ui.ClickLabel(f.lblOther)
+        f.txtN.Text = "12" : f.txtA.Text = "16959" : f.txtM.Text = "20147" : f.txtK.Text = "3831"
+        f.txtTrcent.Text = "5300" : f.txtRm.Text = "500000"
+        Assert.Empty(Ui.Click(f.btnCompute))
+        Assert.Equal("97420", f.txtOL.Text)
+        Assert.False(f.txtModK.Visible Or f.txtConc.Visible)
+    End Sub
+
+    <Fact>
     Public Sub TrackCentreBelowTheMinimumIsRefused()
         f.cbo1.Text = "60 Kg 1 in 12 CFH (ORDY-W)"
         f.txtTrcent.Text = "4000"

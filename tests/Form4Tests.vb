@@ -38,6 +38,18 @@ Public Class Form4Tests
         Assert.Equal("22912 16989 39901", AngleF(f.optG1, "60 Kg 1 in 12 CFH (CMS-CONC)", "Yes", "12|OK"))
     End Sub
 
+    ' Cancelling the count asked after Yes removes no sleeper.
+    <Theory>
+    <InlineData("60 Kg 1 in 12 CFH (CMS-CONC)", "28412 16989 45401", "Keep All Long Sleepers")>
+    <InlineData("52 Kg 1 in 12 CFH (CMS-CONC)", "28414 16989 45403", "Keep All Long Sleepers")>
+    <InlineData("60 Kg/52 Kg/90 R 1 in 8.5 CFH (CMS-CONC)", "19786 12025 31811", "Keep all long Concrete sleepers")>
+    <InlineData("60 Kg 1 in 16 CFH (CMS-CONC)", "39558 20970 60528", "Keep  All long Concerte Sleepers")>
+    <InlineData("60 Kg 1 in 20 CFH (CMS-CONC)", "47181 25850 73031", "Keep  All long Concerte Sleepers")>
+    Public Sub CancelledSleeperCountRemovesNone(turnout As String, expected As String, advice As String)
+        Assert.Equal(expected, AngleF(f.optG1, turnout, "Yes", "|Cancel"))
+        Assert.Equal(advice, MyProject.Forms.Form1.strConc)
+    End Sub
+
     <Fact>
     Public Sub DedicatedFreightTurnoutTakesTheEnhancedLengthOnYes()
         ' X = M + K: 20147 + 8496 with Yes, 20147 + 4896 with No.

@@ -49,6 +49,37 @@ Public Class Form5Tests
     End Sub
 
     <Fact>
+    Public Sub TurnoutOfTheOtherGaugeIsNoSelection()
+        f.optG2.PerformClick()
+        f.cbo2.Text = "75 R 1 in 12 SFH/CFH (ORDY-W)"
+        f.optG1.PerformClick()
+        f.optT1.Checked = True
+        f.txtTrcent.Text = "4725" : f.txtRadius.Text = "400000"
+        Assert.Equal({"Type of Crossing not selected"}, Ui.Click(f.btnCompute))
+        Assert.Equal("", f.txtX.Text)
+    End Sub
+
+    <Fact>
+    Public Sub OtherTypeAfterAConcreteTurnoutShowsNoModifiedLength()
+        f.optG1.PerformClick()
+        f.cbo1.Text = "60 Kg 1 in 12 CFH (CMS-CONC)"
+        f.optT1.Checked = True
+        f.txtTrcent.Text = "4725" : f.txtRadius.Text = "400000"
+        Ui.Click(f.btnCompute, "No")
+        Assert.True(f.txtModK.Visible)
+        f.btnReset.PerformClick()
+        f.optG1.PerformClick()
+        Ui.ClickLabel(f.lblOther)
+        f.txtN.Text = "12" : f.txtA.Text = "16959" : f.txtM.Text = "20147" : f.txtK.Text = "3831"
+        f.optT1.Checked = True
+        f.txtTrcent.Text = "4725" : f.txtRadius.Text = "400000"
+        Ui.Click(f.btnCompute)
+        Assert.Equal("90297", f.txtOL.Text)
+        Assert.False(f.txtModK.Visible)
+        Assert.True(f.btnFI.Visible)
+    End Sub
+
+    <Fact>
     Public Sub ResetLeavesTheRadiusToBeEnteredAgain()
         Compute(f.optT1, "52 Kg 1 in 8.5 SLH/CFH (CMS-W)", "4700", "400000")
         f.btnReset.PerformClick()

@@ -26,6 +26,28 @@ Public Class Form6Tests
     Public Sub SidingOutsideTheMainLineCurve()
         Assert.Empty(Compute(f.optT1, "1000000"))
         Assert.Equal({"790062", "491665", "83110", "120217"}, {f.txtRL.Text, f.txtRc.Text, f.txtX.Text, f.txtOL.Text})
+        ' Print goes ahead only on OK.
+        Assert.False(Ui.Prints(f.btnPrint, f.PrintDocument1, "Cancel"))
+        Assert.True(Ui.Prints(f.btnPrint, f.PrintDocument1, "OK"))
+    End Sub
+
+    <Fact>
+    Public Sub NoConnectionTypeGivesItsMessageAndNoResult()
+        f.txtRm.Text = "1000000"
+        Assert.Equal({"Connection Type not selected"}, Ui.Click(f.btnCompute))
+        Assert.False(f.btnPrint.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub OtherTypeOutsideTheRadiusTableIsRefused()
+        Compute(f.optT1, "1000000")
+        f.btnReset.PerformClick()
+        f.optG1.PerformClick()
+        Ui.ClickLabel(f.lblOther)
+        f.txtN.Text = "10" : f.txtA.Text = "14000" : f.txtM.Text = "17000" : f.txtK.Text = "3500"
+        f.txtTrcent.Text = "5300"
+        Assert.Equal({"Turnout Radius not known"}, Compute(f.optT1, "1000000"))
+        Assert.Equal("", f.txtX.Text)
     End Sub
 
     <Fact>
