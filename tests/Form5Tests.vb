@@ -52,10 +52,7 @@ Public Class Form5Tests
     Public Sub TurnoutOfTheOtherGaugeIsNoSelection()
         f.optG2.PerformClick()
         f.cbo2.Text = "75 R 1 in 12 SFH/CFH (ORDY-W)"
-        f.optG1.PerformClick()
-        f.optT1.Checked = True
-        f.txtTrcent.Text = "4725" : f.txtRadius.Text = "400000"
-        Assert.Equal({"Type of Crossing not selected"}, Ui.Click(f.btnCompute))
+        Assert.Equal({"Type of Crossing not selected"}, Compute(f.optT1, "Rail and Type of Crossing", "4725", "400000"))
         Assert.Equal("", f.txtX.Text)
     End Sub
 
@@ -71,9 +68,7 @@ Public Class Form5Tests
         f.optG1.PerformClick()
         Ui.ClickLabel(f.lblOther)
         f.txtN.Text = "12" : f.txtA.Text = "16959" : f.txtM.Text = "20147" : f.txtK.Text = "3831"
-        f.optT1.Checked = True
-        f.txtTrcent.Text = "4725" : f.txtRadius.Text = "400000"
-        Ui.Click(f.btnCompute)
+        Compute(f.optT1, "other type", "4725", "400000")
         Assert.Equal("90297", f.txtOL.Text)
         Assert.False(f.txtModK.Visible)
         Assert.True(f.btnFI.Visible)
