@@ -25,9 +25,9 @@ Public Class Form16
             Grid1.Rows.Add(New Object() {"52 KG", "1 in 8.5 PSC,CMS", "C.F.H", 12025, 16486, 1500, 14270, _
             2216, 5516, "RT-4865"})
             Grid1.Rows.Add(New Object() {"60 KG", "1 in 12 PSC, CMS", "C.F.H", 16989, 22912, 1141, 20111, _
-            2803, 8301, "RT-4218"})
+            2801, 8301, "RT-4218"})
             Grid1.Rows.Add(New Object() {"52 KG", "1 in 12 PSC,CMS", "C.F.H", 16989, 22914, 1141, 20111, _
-            2801, 8303, "RT-4218"})
+            2803, 8303, "RT-4218"})
             Grid1.Rows.Add(New Object() {"60 KG", "1 in 16 PSC, CMS", "C.F.H", 20970, 30558, 844, 26794, _
             3764, 12764, "RDSO/T-5691"})
             Grid1.Rows.Add(New Object() {"60 KG", "1 in 20 PSC, CMS", "C.F.H", 25850, 38031, 844, 33480, _
@@ -266,7 +266,7 @@ Public Class Form16
                 175, 1877, "4-45-49", " 0-20-0", 441360})
         Grid2.Rows.Add(New Object() {"60KG", "16", "C.FH", 35720, 11200, 11200, _
                   145, 2526, "3-34-35", " 0-20-0", 784993})
-        Grid2.Rows.Add(New Object() {"60KG", "202", "C.FH", 46027, 12460, 12460, _
+        Grid2.Rows.Add(New Object() {"60KG", "20", "C.FH", 46027, 12460, 12460, _
                 133, 1877, "2-51-45", " 0-20-0", 1283100})
         ' The metre gauge group starts here. Its F values come from the same crossing numbers as
         ' BG, so they repeat the BG angles.
