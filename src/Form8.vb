@@ -284,9 +284,9 @@ Public Class Form8
         Dim s As Size = Me.Size
         If Memoryimage IsNot Nothing Then Memoryimage.Dispose()
         Memoryimage = New Bitmap(s.Width, s.Height, myGraphics)
-        Dim momeryGraphics As Graphics = Graphics.FromImage(Memoryimage)
-        momeryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
-        momeryGraphics.Dispose()
+        Dim memoryGraphics As Graphics = Graphics.FromImage(Memoryimage)
+        memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
+        memoryGraphics.Dispose()
         myGraphics.Dispose()
     End Sub
     Private Sub printDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
