@@ -34,7 +34,6 @@ Public Class Form14
     Dim sngA2O2O1 As Single
     Dim sngK4 As Single
     Dim sngTHETA As Single
-    Dim snhPHI As Single
     Dim sngS2 As Single
     Dim strG As String
     Dim intP(5) As Integer
@@ -225,9 +224,9 @@ Public Class Form14
     Private Sub CaptureScreen()
         Dim myGraphics As Graphics = Me.CreateGraphics()
         Dim s As Size = Me.Size
-        If MemoryImage IsNot Nothing Then MemoryImage.Dispose()
-        MemoryImage = New Bitmap(s.Width, s.Height, myGraphics)
-        Dim memoryGraphics As Graphics = Graphics.FromImage(MemoryImage)
+        If Memoryimage IsNot Nothing Then Memoryimage.Dispose()
+        Memoryimage = New Bitmap(s.Width, s.Height, myGraphics)
+        Dim memoryGraphics As Graphics = Graphics.FromImage(Memoryimage)
         ' This copies whatever is on screen at the form's bounds, including any window lying over
         ' it.
         memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
@@ -235,7 +234,7 @@ Public Class Form14
         myGraphics.Dispose()
     End Sub
     Private Sub printDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        e.Graphics.DrawImage(MemoryImage, 0, 0)
+        e.Graphics.DrawImage(Memoryimage, 0, 0)
     End Sub
 
     
