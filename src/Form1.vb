@@ -101,8 +101,7 @@ Public Class Form1
                     ' it was.
                     sngN = 12 : sngA = 16989 : sngM = 20111 : sngK = 8301 : sngG = 1673
                     intY = MsgBox("Do you want to remove some or all (10) long sleepers to reduce the overall length ?", MsgBoxStyle.YesNo, "60 Kg 1 in 12 CFH (CMS-CONC) Layout")
-                    ' MsgBox returns 6 for Yes.
-                    If intY = 6 Then ' yes
+                    If intY = vbYes Then
                         strY1 = InputBox("The maximum Number of sleepers that can be removed is 10 behind the crossing due to Prepositioned inserts ", " give number of sleepers to be removed. ?", "10")
                         ' Val reads the leading number and gives 0 for a cancelled prompt or text
                         ' with no number. CInt then rounds half to even, so "2.5" gives 2 and "3.5"
@@ -133,7 +132,7 @@ Public Class Form1
                 Case "52 Kg 1 in 12 CFH (CMS-CONC)"
                     sngN = 12 : sngA = 16989 : sngM = 20111 : sngK = 8303 : sngG = 1673
                     intY = MsgBox("Do you want to remove some or all (10) long sleepers to reduce the overall length ?", MsgBoxStyle.YesNo, "52 Kg 1 in 12 CFH (CMS-CONC) Layout")
-                    If intY = 6 Then ' yes
+                    If intY = vbYes Then
                         strY1 = InputBox("The maximum Number of sleepers that can be removed is 10 behind the crossing due to Prepositioned inserts ", " give number of sleepers to be removed. ?", "10")
                         ' This works the same way as the 60 Kg case. The cap is 10 at 550 each, so
                         ' 8303 - 5500 = 2803.
@@ -159,7 +158,7 @@ Public Class Form1
                     sngN = 12 : sngA = 17624 : sngM = 20147 : sngK = 4896 ' more than W with flexibility 3
                     strConc = "Extended length due to prepositoned inserts not considered"
                     intY = MsgBox("Do you want to consider the enhanced length due to prepositioed inserts ?", MsgBoxStyle.YesNo, "Say Yes or No")
-                    If intY = 6 Then ' yes
+                    If intY = vbYes Then
                         ' Yes replaces sngK with a fixed figure instead of subtracting per
                         ' sleeper. Here the increase is 8496 - 4896 = 3600.
                         sngK = 8496 : strConc = "Enhanced length due to prepositioned insers considered"
@@ -168,7 +167,7 @@ Public Class Form1
                     sngN = 8.5 : sngA = 12025 : sngM = 14295 : sngK = 4448
                     strConc = "Extended length due to prepositoned inserts not considered"
                     intY = MsgBox("Do you want to consider the enhanced length due to prepositioed inserts ?", MsgBoxStyle.YesNo, "Say Yes or No")
-                    If intY = 6 Then ' yes
+                    If intY = vbYes Then
                         ' The Yes value is 600 above the base: 5048 - 4448.
                         sngK = 5048 : strConc = "Enhanced length due to prepositioned insers considered"
                     End If
@@ -176,7 +175,7 @@ Public Class Form1
                     sngN = 12 : sngA = 18879 : sngM = 20147 : sngK = 6736
                     strConc = "Extended length due to prepositoned inserts not considered"
                     intY = MsgBox("Do you want to consider the enhanced length due to prepositioed inserts ?", MsgBoxStyle.YesNo, "Say Yes or No")
-                    If intY = 6 Then ' yes
+                    If intY = vbYes Then
                         ' The Yes value is 3550 above the base: 10286 - 6736.
                         sngK = 10286 : strConc = "Enhaned length due to prepositioned insers considered"
                     End If
@@ -184,7 +183,7 @@ Public Class Form1
                     sngN = 12 : sngA = 23085 : sngM = 20047 : sngK = 5128
                     strConc = "Extended length due to prepositoned inserts not considered"
                     intY = MsgBox("Do you want to consider the enhanced length due to prepositioed inserts ?", MsgBoxStyle.YesNo, "Say Yes or No")
-                    If intY = 6 Then ' yes
+                    If intY = vbYes Then
                         ' The Yes value is 7200 above the base: 12328 - 5128.
                         sngK = 12328 : strConc = "Enhanced length due to prepositioned insers considered"
                     End If
@@ -203,7 +202,7 @@ Public Class Form1
                 Case "60 Kg/52 Kg/90 R 1 in 8.5 CFH (CMS-CONC)"
                     sngN = 8.5 : sngA = 12025 : sngM = 14270 : sngK = 5516 : sngG = 1673
                     intY = MsgBox("Do you want to remove some or all (6) long sleepers to reduce the overall length ?", MsgBoxStyle.YesNo, "60 Kg/52Kg/90R 1 in 8.5 CFH (CMS-CONC) Layout")
-                    If intY = 6 Then ' yes
+                    If intY = vbYes Then
                         strY1 = InputBox("The maximum Number of sleepers that can be removed is 6 behind the crossing due to Prepositioned inserts ", " give number of sleepers to be removed. ?", "6")
                         ' For 1 in 8.5 the cap is 6 at 550 each. At the cap, sngK = 5516 - 3300 =
                         ' 2216.
@@ -234,7 +233,7 @@ Public Class Form1
                 Case "60 Kg 1 in 16 CFH (CMS-CONC)"  ' latest figures as advised by DB CE
                     sngN = 16 : sngA = 20970 : sngM = 26794 : sngK = 12764 : sngG = 1673
                     intY = MsgBox("Do you want to remove some or all (15) long sleepers to reduce the overall length ?", MsgBoxStyle.YesNo, "60 Kg1 in 16 CFH (CMS-CONC) Layout")
-                    If intY = 6 Then ' yes
+                    If intY = vbYes Then
                         strY1 = InputBox("The maximum Number of sleepers that can be removed is 15 behind the crossing due to Prepositioned inserts ", " give number of sleepers to be removed. ?", "15")
                         ' For 1 in 16 the cap is 15 sleepers.
                         intY1 = CInt(Val(strY1))
@@ -278,7 +277,7 @@ Public Class Form1
                 Case "60 Kg 1 in 20 CFH (CMS-CONC)"
                     sngN = 20 : sngA = 25850 : sngM = 33481 : sngK = 13700 : sngG = 1673
                     intY = MsgBox("Do you want to remove some or all (15) long sleepers to reduce the overall length ?", MsgBoxStyle.YesNo, "60 Kg1 in 20 CFH (CMS-CONC) Layout")
-                    If intY = 6 Then ' yes
+                    If intY = vbYes Then
                         strY1 = InputBox("The maximum Number of sleepers that can be removed is 10 behind the crossing due to Prepositioned inserts ", " give number of sleepers to be removed. ?", "15")
                         ' The clamp below is 15 and the default entry is "15".
                         intY1 = CInt(Val(strY1))

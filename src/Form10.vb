@@ -349,10 +349,10 @@ Public Class Form10
                         btnCompute.Enabled = False
                         btnPrint.Enabled = True
                         btnFI.Visible = True
-                        ' intY is copied from Form1 only for a listed turnout. For these two codes
+                        ' intY is copied from Form1 only for a listed turnout. For these two answers
                         ' the Transfer button is hidden, so the trial cannot go into the summary.
                         ' The value shown is M + K, the same sum as B.
-                        If intY = 6 Or intY = 7 Then
+                        If intY = vbYes Or intY = vbNo Then
                             txtModK.Visible = True
                             lblModK.Visible = True
                             txtConc.Visible = True

@@ -163,9 +163,9 @@ Public Class Form14
                 Else
                     optG1.Enabled = False
                 End If
-                ' The B value and the Form1.strConc note are shown only when Form1 set intY to 6
-                ' or 7 for this turnout; an other type leaves intY at 0.
-                If intY = 6 Or intY = 7 Then
+                ' The B value and the Form1.strConc note are shown only when Form1 set intY to
+                ' vbYes or vbNo for this turnout; an other type leaves intY at 0.
+                If intY = vbYes Or intY = vbNo Then
                     txtModK.Visible = True
                     lblModK.Visible = True
                     txtConc.Visible = True

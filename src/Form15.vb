@@ -133,13 +133,13 @@ Public Class Form15
             sngOL = sngX + 2 * sngA
             sngX2 = CSng(sngX1 + sngS * Math.Cos(sngPHI))
             sngY2 = CSng(sngY1 + sngS * Math.Sin(sngPHI))
-            ' An OK-only box returns 1, so intPress becomes 1 here, and that blocks the results
-            ' below.
+            ' An OK-only box returns vbOK, so intPress becomes vbOK here, and that blocks the
+            ' results below.
             If sngR1 <= 218000 Then
                 intPress = MsgBox(" Increas number of long sleepers for removal or Change track centres ", MsgBoxStyle.Critical Or MsgBoxStyle.OkOnly, "Connecting Curve too Sharp")
             End If
 
-            If intPress <> 1 Then
+            If intPress <> vbOK Then
                 txtR1.Text = Format(sngR1, "####")
                 txtS.Text = Format(sngS, "####")
                 txtR1.Text = Format(sngR1, "####")
@@ -152,8 +152,7 @@ Public Class Form15
                 txtX2.Text = Format((sngA + sngX2), "####")
                 txtY2.Text = Format(sngY2, "####")
                 txtOL.Text = Format(sngOL, "####")
-                ' 6 and 7 are the Yes and No results of the sleeper-removal question.
-                If intY = 6 Or intY = 7 Then
+                If intY = vbYes Or intY = vbNo Then
                     txtModK.Visible = True
                     lblModK.Visible = True
                     txtConc.Visible = True

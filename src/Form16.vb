@@ -5,7 +5,7 @@
 Public Class Form16
 
     ''' <summary>
-    ''' Holds the MsgBox answer as a plain Integer, compared to 6 below.
+    ''' Holds the MsgBox answer as a plain Integer, compared to vbYes below.
     ''' </summary>
     Private intP As Integer
 
@@ -13,10 +13,10 @@ Public Class Form16
         ' Runs before the form is first shown, so the dialog blocks until a gauge is picked.
         intP = MsgBox("By default Centre line data is printed for BG However if you want results for MG/NG then Click No", _
             MsgBoxStyle.YesNo, "Clock NO if you want results for MG/NG")                                                    'prompt for BG/MG/NG, response kept in intP
-        ' MsgBox returns a MsgBoxResult, and 6 is Yes. Any other answer takes the MG/NG branch.
+        ' Any answer other than Yes takes the MG/NG branch.
         ' The choice is read only once, when the form loads, so Grid1 holds one gauge for the life
         ' of the form.
-        If intP = 6 Then
+        If intP = vbYes Then
             '========================================================================="
             ''     To show Centre line laying More BG                                ''
             '========================================================================="

@@ -29,36 +29,35 @@ Public Class Form4
             intP(intI) = 0
         Next intI
         If txtGauge.Text = "" Then
-            ' MsgBox with style 0 shows only OK and returns 1, so every failed check leaves the
-            ' sub.
-            intP(0) = MsgBox("Select Gauge !", 0, "Gauge not selected")
-            If intP(0) = 1 Then
+            ' An OK-only MsgBox returns vbOK, so every failed check leaves the sub.
+            intP(0) = MsgBox("Select Gauge !", MsgBoxStyle.OkOnly, "Gauge not selected")
+            If intP(0) = vbOK Then
                 Exit Sub
             End If
         End If
 
         If optT1.Checked = False And optT2.Checked = False Then
-            intP(1) = MsgBox("Select Type of intersection angle !", 0, "intersection angle Type not selected")
-            If intP(1) = 1 Then
+            intP(1) = MsgBox("Select Type of intersection angle !", MsgBoxStyle.OkOnly, "intersection angle Type not selected")
+            If intP(1) = vbOK Then
                 Exit Sub
             End If
         End If
 
         If optT2.Checked = True And txtPhi.Text = "" Then
-            intP(2) = MsgBox("Intersection angle not given !", 0, "Give intersection angle")
-            If intP(2) = 1 Then
+            intP(2) = MsgBox("Intersection angle not given !", MsgBoxStyle.OkOnly, "Give intersection angle")
+            If intP(2) = vbOK Then
                 Exit Sub
             End If
         End If
         If optT2.Checked = True And txtRadius.Text = "" Then
-            intP(3) = MsgBox("Connecting curve Radius not given !", 0, "Give Connecting curve Radius")
-            If intP(3) = 1 Then
+            intP(3) = MsgBox("Connecting curve Radius not given !", MsgBoxStyle.OkOnly, "Give Connecting curve Radius")
+            If intP(3) = vbOK Then
                 Exit Sub
             End If
         End If
         If optT2.Checked = True And txtS.Text = "" Then
-            intP(4) = MsgBox("Length of Desired Straight not given !", 0, "Give Length of desired Straight")
-            If intP(4) = 1 Then
+            intP(4) = MsgBox("Length of Desired Straight not given !", MsgBoxStyle.OkOnly, "Give Length of desired Straight")
+            If intP(4) = vbOK Then
                 Exit Sub
             End If
         End If
@@ -75,8 +74,8 @@ Public Class Form4
         ' This placeholder must match the combo text set in the designer and in Reset, or an
         ' unselected turnout passes the check.
         If strTO = "Rail and Type of Crossing" Then
-            intP(5) = MsgBox("Select Type of crossing !", 0, "Type of Crossing not selected")
-            If intP(5) = 1 Then
+            intP(5) = MsgBox("Select Type of crossing !", MsgBoxStyle.OkOnly, "Type of Crossing not selected")
+            If intP(5) = vbOK Then
                 Exit Sub
             End If
         End If

@@ -290,7 +290,7 @@ Public Class Form5
         btnFI.Visible = True
 
         ' intY is copied from Form1 only for a listed turnout; the "other type" path leaves it 0.
-        If intY = 6 Or intY = 7 Then ' Displaying Values K and M for  50 and 52 kg 12 Sleeper
+        If intY = vbYes Or intY = vbNo Then ' Displaying Values K and M for  50 and 52 kg 12 Sleeper
             txtModK.Visible = True
             lblModK.Visible = True
             txtConc.Visible = True

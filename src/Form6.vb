@@ -171,9 +171,9 @@ Public Class Form6
                     ' smaller than RT, RL comes out negative, so checks and display use Abs.
                     sngRL = (sngRT * sngRm) / (sngRm - sngRT)
                     Lead_Curve()
-                    ' A MsgBox answer of 1 is OK on the "not feasible" box, and 7 is No on the
-                    ' "continue?" box. Either one stops the calculation.
-                    If intP(8) = 1 Or intP(8) = 7 Then Exit Sub
+                    ' An OK on the "not feasible" box or a No on the "continue?" box stops the
+                    ' calculation.
+                    If intP(8) = vbOK Or intP(8) = vbNo Then Exit Sub
 
                     sngA1 = (sngD - sngG - 2 * sngK * Math.Tan(sngF / 2)) / ((2 * sngRm + sngD - sngG) * Math.Tan(sngF / 2))
 
@@ -183,7 +183,7 @@ Public Class Form6
 
                     sngRC = (((sngRm + sngK * Math.Tan(sngF / 2)) * Math.Sin(sngPHI)) / Math.Sin(sngPHI + sngF)) + sngG + (sngK * Math.Tan(sngF / 2))
                     Con_Curve()
-                    If intP(9) = 7 Then Exit Sub
+                    If intP(9) = vbNo Then Exit Sub
 
                     ' Arc length along the main line's outer rail plus K. The overall length then
                     ' adds A and M.
@@ -194,7 +194,7 @@ Public Class Form6
                 If optT2.Checked Then
                     sngRL = (sngRT * sngRm) / (sngRm - sngRT)
                     Lead_Curve()
-                    If intP(8) = 1 Or intP(8) = 7 Then Exit Sub
+                    If intP(8) = vbOK Or intP(8) = vbNo Then Exit Sub
 
                     sngS = Val(txtS.Text)
 
@@ -207,7 +207,7 @@ Public Class Form6
                     sngRC = (sngRC1 - sngRC3) / sngRC2
 
                     Con_Curve()
-                    If intP(9) = 7 Then Exit Sub
+                    If intP(9) = vbNo Then Exit Sub
 
                     ' sngA2 is the cosine of PHI. The Atan form equals Acos only for sngA2 in (0,
                     ' 1]. Outside that range, Sqrt of a negative number gives NaN.
@@ -227,7 +227,7 @@ Public Class Form6
                     ' RT = 441360 and Rm = 1000000, RL is about 306210.
                     sngRL = (sngRT * sngRm) / (sngRm + sngRT)
                     Lead_Curve()
-                    If intP(8) = 1 Or intP(8) = 7 Then Exit Sub
+                    If intP(8) = vbOK Or intP(8) = vbNo Then Exit Sub
 
                     sngA3 = (sngD - sngG - 2 * sngK * Math.Tan(sngF / 2)) / ((2 * sngRm - sngD - sngG) * Math.Tan(sngF / 2))
 
@@ -237,7 +237,7 @@ Public Class Form6
 
                     sngRC = ((sngRm - sngG - sngK * Math.Tan(sngF / 2)) * Math.Sin(sngPHI)) / Math.Sin(sngALPHA) - sngK * Math.Tan(sngF / 2)
                     Con_Curve()
-                    If intP(9) = 7 Then Exit Sub
+                    If intP(9) = vbNo Then Exit Sub
 
                     ' The main line length is measured along the inner rail, so the radius is Rm -
                     ' G. This matches the label text set in optT3_CheckedChanged.
@@ -436,7 +436,7 @@ Public Class Form6
         End If
     End Sub
     ''' <summary>
-    ''' Asks only when the radius lies between the two limits. A "No" (7) in intP(9) stops the
+    ''' Asks only when the radius lies between the two limits. A "No" in intP(9) stops the
     ''' calculation. Sharper radii are reported after the results are shown.
     ''' </summary>
     Private Sub Con_Curve()
@@ -455,7 +455,7 @@ Public Class Form6
     End Sub
     ''' <summary>
     ''' Radii are in mm, so 220000 means 220 m. Below the lower limit the OK-only box sets intP(8)
-    ''' to 1. Between the limits a "No" sets it to 7.
+    ''' to vbOK. Between the limits a "No" sets it to vbNo.
     ''' </summary>
     Private Sub Lead_Curve()
 
