@@ -215,7 +215,7 @@ Public Class Form10
                                 ' The angle is split into whole degrees, whole minutes and seconds
                                 ' with a decimal. For example, 4.7636 degrees gives 4, 45 and
                                 ' about 49.0.
-                                sngPHI1 = sngPHI * 180 / 3.14159265358979
+                                sngPHI1 = sngPHI * 180 / Math.PI
                                 intDeg = Int(sngPHI1)
                                 sngMin = 60 * (sngPHI1 - intDeg)
                                 intMin = Int(sngMin)
@@ -283,7 +283,7 @@ Public Class Form10
                                 ' comes out negative and the check below refuses it.
                                 sngPHI = Math.Acos(sngK2) - sngPSI
                                 If Single.IsNaN(sngPHI) Then sngPHI = 0
-                                sngPHI1 = sngPHI * 180 / 3.14159265358979
+                                sngPHI1 = sngPHI * 180 / Math.PI
                                 intDeg = Int(sngPHI1)
                                 sngMin = 60 * (sngPHI1 - intDeg)
                                 intMin = Int(sngMin)
